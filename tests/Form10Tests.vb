@@ -36,8 +36,8 @@ Public Class Form10Tests
 	Public Sub ChoosingAQuizShowsOnlyItsQuestion()
 		Using form = Shown()
 			For n = 0 To 5
-				For Each label In Questions(form)
-					label.Visible = True
+				For i = 0 To 5
+					Questions(form)(i).Visible = i <> n
 				Next
 				form.Combo1.SelectedIndex = n
 				Assert.Equal({n}, VisibleIndexes(Questions(form)))
@@ -50,8 +50,8 @@ Public Class Form10Tests
 	Public Sub AnswerShowsOnlyTheChosenQuizsAnswer()
 		Using form = Shown()
 			For n = 0 To 5
-				For Each label In Answers(form)
-					label.Visible = True
+				For i = 0 To 5
+					Answers(form)(i).Visible = i <> n
 				Next
 				form.Combo1.SelectedIndex = n
 				form.Command1.PerformClick()
