@@ -11,10 +11,17 @@ Friend Class Form10
 	
 	''' <summary>
 	''' All question labels sit at the same location, so every other one must be hidden or their
-	''' texts overlap. Any other index, such as -1, changes nothing.
+	''' texts overlap. Any answer still showing belongs to the quiz chosen before, so all answer
+	''' labels are hidden first. Any other index, such as -1, changes no question label.
 	''' </summary>
 	Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
 		
+		Label3.Visible = False
+		Label5.Visible = False
+		Label7.Visible = False
+		Label9.Visible = False
+		Label11.Visible = False
+		Label13.Visible = False
 		If Combo1.SelectedIndex = 0 Then
 			Label2.Visible = True
 			Label4.Visible = False

@@ -33,11 +33,12 @@ Public Class Form10Tests
 	End Sub
 
 	<Fact>
-	Public Sub ChoosingAQuizShowsOnlyItsQuestion()
+	Public Sub ChoosingAQuizShowsOnlyItsQuestionAndHidesAnyAnswer()
 		Using form = Shown()
 			For n = 0 To 5
 				For i = 0 To 5
 					Questions(form)(i).Visible = i <> n
+					Answers(form)(i).Visible = True
 				Next
 				form.Combo1.SelectedIndex = n
 				Assert.Equal({n}, VisibleIndexes(Questions(form)))
